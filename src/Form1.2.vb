@@ -16,7 +16,7 @@ Partial Public Class Form1
     Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
     Friend WithEvents tsBodyMailCoordinate As System.Windows.Forms.ToolStripStatusLabel
 
-    Private Sub bRemoveContact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub bRemoveContact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bRemoveContact.Click
 
         ' Any error in this handler is ignored and execution continues with the next statement.
         On Error Resume Next
@@ -56,7 +56,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bUncheckAll.Click
         Dim i As Integer
         For i = 0 To cContactList.Items.Count - 1
             cContactList.SetItemChecked(i, (False))
@@ -66,7 +66,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button3_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bRemoveAllItem.Click
         cContactList.Items.Clear()
         ' Refreshes the contact count after the list is emptied.
         ContaContatti()
@@ -74,7 +74,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub cContactList_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cContactList_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cContactList.Click
         ' With no selection SelectedIndex is -1, so the label reads "Contact 0/N". Index 2 of 10
         ' reads "Contact 3/10".
         tsBodyMailCoordinate.Text = "Contact " & (CDbl(cContactList.SelectedIndex.ToString) + 1) & "/" & cContactList.Items.Count
@@ -82,13 +82,13 @@ Partial Public Class Form1
     End Sub
 
     'Apre il form per il set-up
-    Private Sub ImpostazioniToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImpostazioniToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImpostazioniToolStripMenuItem.Click
         frmImpostazioni.Show()
     End Sub
 
     'Aggiunge lista di attacchmant all'email
 
-    Private Sub bAddAttacchmant_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub bAddAttacchmant_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bAddAttacchmant.Click
         OpenFileDialog1.Filter = "Text file(*.txt)|*.txt|File HTML (*.html)|*.html|All (*.*)|*.*"
 
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -98,7 +98,7 @@ Partial Public Class Form1
     End Sub
 
     'rimuove attacchmant dalla lista allegati
-    Private Sub bRemoveAttach_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub bRemoveAttach_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bRemoveAttach.Click
         If lbAttacch.SelectedIndex <> -1 Then
             lbAttacch.Items.RemoveAt(lbAttacch.SelectedIndex)
         End If
@@ -107,7 +107,7 @@ Partial Public Class Form1
 
     'Carica il file nel body
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyLoad.Click
         OpenFileDialog1.Filter = "Text file (*.txt)|*.txt|File HTML (*.html)|*.html|All (*.*)|*.*"
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' The file is read as plain text, so HTML source shows up as markup rather than being
@@ -118,7 +118,7 @@ Partial Public Class Form1
 
     'Salva il body in un file
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodySave.Click
         SaveFileDialog1.Filter = "Text file (*.txt)|*.txt|File HTML (*.html)|*.html|All (*.*)|*.*"
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim writer As New System.IO.StreamWriter(SaveFileDialog1.FileName)
@@ -131,7 +131,7 @@ Partial Public Class Form1
     End Sub
 
     'Anteprima mail
-    Private Sub ToolStripButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyPreview.Click
         ' The preview always goes to the same file in the current directory, so each preview
         ' overwrites the last one. It is then opened with the default handler for .html.
         Dim pathFilePrewiew As String = My.Computer.FileSystem.CurrentDirectory & "\preview_mail.html"
@@ -152,22 +152,22 @@ Partial Public Class Form1
     ' Toolbar MAil Body
 
     ' Taglia
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyCut.Click
         txtBody.Cut()
     End Sub
 
     ' Copia
-    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyCopy.Click
         txtBody.Copy()
     End Sub
 
     ' Incolla
-    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyPaste.Click
         txtBody.Paste()
     End Sub
 
     'Allinea a sinistra testo
-    Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyAlignLeft.Click
         ' Assigning SelectedText replaces the current selection, so any selected text is replaced
         ' by the empty tag pair, not wrapped in it. With no selection the tag is inserted at the
         ' caret.
@@ -211,7 +211,7 @@ Partial Public Class Form1
     End Sub
 
     'Print
-    Private Sub tsBodyPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsBodyPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyPrint.Click
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             PrintDialog1.Document.Print()
         End If
@@ -282,7 +282,7 @@ Partial Public Class Form1
         frmTable.Show()
     End Sub
 
-    Private Sub lbAttacch_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub lbAttacch_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lbAttacch.DragEnter
         ' Only the first format offered by the drag data is checked. Each dropped path is added as
         ' it is, without checking for duplicates.
         If e.Data.GetFormats()(0) = "FileDrop" Then
@@ -298,19 +298,20 @@ Partial Public Class Form1
     End Sub
 
     'New body
-    Private Sub tsBodyNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsBodyNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyNew.Click
         If txtBody.Text <> "" Then
             ' Only Yes clears the body. No and Cancel both keep the current text.
             Dim funziona As DialogResult = MessageBox.Show("Go on?", "There are some contenents", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
             Select Case funziona
                 Case Windows.Forms.DialogResult.Yes
                     txtBody.Text = ""
-
+                Case Else
+                    Exit Sub
             End Select
 
         End If
 
-        ' In HTML mode the template replaces the body whatever the answer to the prompt was.
+        ' In HTML mode the new body starts from the template.
         If rbHtml.Checked = True Then
             txtBody.Text = "<!DOCTYPE HTML PUBLIC ""-//W3C//DTD HTML 4.0 Transitional//EN"">" & vbCrLf & "<HTML>" & vbCrLf & "<HEAD>" & vbCrLf & "<META content=""text/html; charset=utf-8"" http-equiv=Content-Type>" & vbCrLf & "<META name=GENERATOR content=""MSHTML 8.00.6001.18828"">" & vbCrLf & "</HEAD>" & vbCrLf & "<BODY>" & vbCrLf & vbCrLf & vbCrLf & "</BODY>" & vbCrLf & "</HTML>"
         End If
@@ -363,18 +364,18 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub txtBody_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtBody_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtBody.KeyPress
         ' Updates the status bar with the caret position on each key press.
         tsBodyMailCoordinate.Text = PosizioneCursore()
     End Sub
 
-    Private Sub txtBody_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub txtBody_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtBody.MouseClick
         tsBodyMailCoordinate.Text = PosizioneCursore()
     End Sub
 
 
 
-    Private Sub txtBody_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtBody_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBody.TextChanged
         ' Also covers changes made by code, such as loading a file or inserting a tag.
         tsBodyMailCoordinate.Text = PosizioneCursore()
     End Sub
@@ -499,8 +500,8 @@ Partial Public Class Form1
             Dim writer As New System.IO.StreamWriter(SaveFileDialog1.FileName)
             Dim i As Integer
             For i = 0 To cContactList.Items.Count - 1
-                ' Each contact is written on its own line, without quotes or separators.
-                Dim line As String = "" & cContactList.Items.Item(i) & ""
+                ' Each contact is written on its own line, in quotes, as the CSV import reads it.
+                Dim line As String = """" & cContactList.Items.Item(i) & """"
                 writer.WriteLine(line)
             Next
             writer.Close()
@@ -602,29 +603,26 @@ Partial Public Class Form1
                     uscita = reader.ReadLine
                     txtSubject.Text = uscita.ToString
                 End If
-                ' Only "yes" changes the radio button. "no" or any other value leaves HTML mode as
-                ' it already was.
+                ' "yes" sets HTML mode; "no" or any other value sets plain text.
                 If nextLine.ToString = "[Html]" Then
                     uscita = reader.ReadLine
                     If uscita.ToString = "yes" Then
                         rbHtml.Checked = True
+                    Else
+                        RadioButton1.Checked = True
                     End If
                 End If
-                ' Only "yes" checks SSL. Any other value leaves the box as it was.
+                ' "yes" checks SSL; any other value clears it.
                 If nextLine.ToString = "[SSL]" Then
                     uscita = reader.ReadLine
-                    If uscita.ToString = "yes" Then
-                        cbSSL.Checked = True
-                    End If
+                    cbSSL.Checked = (uscita.ToString = "yes")
                 End If
-                ' Only the single line after [Firma] is read. It is appended to whatever txtFirma
-                ' already holds.
+                ' Only the single line after [Firma] is read, and it replaces the signature.
                 If nextLine.ToString = "[Firma]" Then
                     uscita = reader.ReadLine
-                    ' ReadLine returns Nothing when [Firma] is the last line of the file.
-                    If uscita IsNot Nothing Then
-                        txtFirma.Text += uscita.ToString
-                    End If
+                    ' ReadLine returns Nothing when [Firma] is the last line of the file: the
+                    ' signature is then empty.
+                    txtFirma.Text = uscita
                 End If
 
             Loop

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form1
     Inherits System.Windows.Forms.Form
+
+    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Richiesto da Progettazione Windows Form
+    Private components As System.ComponentModel.IContainer
 
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata in Progettazione Windows Form.  
@@ -1107,4 +1123,97 @@ Partial Class Form1
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImpostazioniToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChiudiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EMailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EsportaEmailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ComeFilemsgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EsportaContattiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileDiTestoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FoglioMSExcelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportHTMLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportaDaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InformazioniSuFastMLSimpleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents tsText As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsBodyNew As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodyLoad As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodySave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodyPrint As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodyPreview As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsBodyCut As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodyCopy As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodyPaste As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodyUndo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodyRedo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsBodyAlignLeft As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodyAlignCenter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodyAlignRight As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodyBold As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodyItalic As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodyUnderline As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents H1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents H2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents H3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents H4ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents H5ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents H6ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsBodyHTMLColor As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodyLink As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodyImg As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBodyTable As System.Windows.Forms.ToolStripButton
+    Friend WithEvents bRemoveAttach As System.Windows.Forms.Button
+    Friend WithEvents cmTextBody As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelezionaTuttoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bAddAttacchmant As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents LabelNotCheckeC As System.Windows.Forms.Label
+    Friend WithEvents LabelCheckedCount As System.Windows.Forms.Label
+    Friend WithEvents LabelCount As System.Windows.Forms.Label
+    Friend WithEvents txtAddContatto As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents bValidateList As System.Windows.Forms.Button
+    Friend WithEvents bUncheckAll As System.Windows.Forms.Button
+    Friend WithEvents bCheckAll As System.Windows.Forms.Button
+    Friend WithEvents bRemoveAllItem As System.Windows.Forms.Button
+    Friend WithEvents bRemoveContact As System.Windows.Forms.Button
+    Friend WithEvents bSaveContacts As System.Windows.Forms.Button
+    Friend WithEvents bAddContact As System.Windows.Forms.Button
+    Friend WithEvents bLoadContactList As System.Windows.Forms.Button
+    Friend WithEvents cmContacList As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents SelezionaTuttaLaListaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeselezionaTuttaLaListaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CopiaContattoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RimuoviContattoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OrdinaListaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents txtReport As System.Windows.Forms.TextBox
+    Friend WithEvents pBar As System.Windows.Forms.ProgressBar
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents bSendMail As System.Windows.Forms.Button
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents BottomToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents TopToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents RightToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents LeftToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents ContentPanel As System.Windows.Forms.ToolStripContentPanel
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents cDialog1 As System.Windows.Forms.ColorDialog
 End Class

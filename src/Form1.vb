@@ -48,6 +48,9 @@ Partial Public Class Form1
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents cbDeliveryFailure As System.Windows.Forms.CheckBox
 
+    ' Window title, the program's name as the status bar gives it.
+    Private titolo As String = "Fast ML 1.0"
+
     Function IsValidEmail(ByVal email As String) As Boolean
 
 
@@ -107,17 +110,17 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ChiudiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChiudiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChiudiToolStripMenuItem.Click
         Application.Exit()
     End Sub
 
-    Private Sub InformazioniSuFastMLSimpleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InformazioniSuFastMLSimpleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InformazioniSuFastMLSimpleToolStripMenuItem.Click
         AboutBox1.Show()
     End Sub
 
     ' ------------------ TX RX Panel ------------------
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bAddContact.Click
         'aggiungi contatto
 
         If txtAddContatto.Text = "" Then
@@ -145,7 +148,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bLoadContactList.Click
 
 
         OpenFileDialog1.Filter = "Text file (*.txt)|*.txt|All (*.*)|*.*"
@@ -175,7 +178,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bCheckAll.Click
         'Seleziona tutto in cContactList
         For i As Integer = 0 To cContactList.Items.Count - 1
             cContactList.SetItemChecked(i, True)
@@ -185,7 +188,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         EMailToolStripMenuItem.Visible = False
         DatabaseMySQLToolStripMenuItem.Visible = False
@@ -202,7 +205,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bSendMail.Click
 
         'Cursore busy
         Me.Cursor = Cursors.WaitCursor
@@ -323,7 +326,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         'Save report
 
         SaveFileDialog1.Filter = "Text file (*.txt)|*.txt|All (*.*)|*.*"
@@ -343,7 +346,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub bSaveContacts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub bSaveContacts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bSaveContacts.Click
         SaveFileDialog1.Filter = "Text file (*.txt)|*.txt|All (*.*)|*.*"
 
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
