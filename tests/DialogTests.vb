@@ -14,8 +14,10 @@ Public Class DialogTests
                     Assert.False(dialog.Visible)
 
                     NewMain().ImpostazioniToolStripMenuItem.PerformClick()
-                    Forms.frmImpostazioni.nUD.Value = 30
-                    Forms.frmImpostazioni.bAnnulla.PerformClick()
+                    dialog = Forms.frmImpostazioni
+                    dialog.nUD.Value = 30
+                    dialog.bAnnulla.PerformClick()
+                    Assert.False(dialog.Visible)
 
                     settings.Reload()
                     Assert.Equal(chosen, settings.bodyTxtFont)
