@@ -72,6 +72,7 @@ Module UI
                                    Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not seen.Contains(x))
                                    If f Is Nothing Then Return
                                    seen.Add(f)
+                                   ' Mono's message box keeps its message in a private field.
                                    Dim message = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                                    texts.Add(If(message Is Nothing, f.Text, CStr(message.GetValue(f))))
                                    If texts.Count > answers.Length Then
