@@ -24,6 +24,7 @@ Partial Public Class Form1
         If cContactList.SelectedIndex <> -1 Then
             cContactList.Items.RemoveAt(cContactList.SelectedIndex)
         End If
+        ContaContatti()
 
     End Sub
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -337,6 +338,7 @@ Partial Public Class Form1
         If cContactList.SelectedIndex <> -1 Then
             cContactList.Items.RemoveAt(cContactList.SelectedIndex)
         End If
+        ContaContatti()
     End Sub
 
     Private Sub CopiaContattoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopiaContattoToolStripMenuItem.Click

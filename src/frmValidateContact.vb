@@ -170,14 +170,14 @@ Public Class frmValidateContact
         If ListBox2.Items.Count <> 0 Then
             Dim i As Integer
 
-
+            ' The kept list replaces the main list, each address checked.
+            Form1.cContactList.Items.Clear()
             For i = 0 To ListBox2.Items.Count - 1
-                ' Appends to the main list without clearing it or checking what it already holds.
-                Form1.cContactList.Items.Add(ListBox2.Items(i))
+                Form1.cContactList.Items.Add(ListBox2.Items(i), True)
             Next
 
         End If
-        Form1.LabelCount.Text = Form1.cContactList.Items.Count
+        Form1.ContaContatti()
         Me.Close()
     End Sub
 End Class

@@ -46,16 +46,18 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub RemoveOneAndRemoveAll_EmptyTheList()
+    Public Sub RemoveOneAndRemoveAll_EmptyTheListAndUpdateTheCounts()
         Run(Sub()
                 Dim f = NewMain()
                 f.cContactList.Items.AddRange({"a@example.com", "b@example.com", "c@example.com"})
                 f.cContactList.SelectedIndex = 1
                 Click(f.bRemoveContact)
                 Assert.Equal({"a@example.com", "c@example.com"}, Contacts(f))
+                Assert.Equal("2/0/2", Counts(f))
                 f.cContactList.SelectedIndex = 0
                 f.RimuoviContattoToolStripMenuItem.PerformClick()
                 Assert.Equal({"c@example.com"}, Contacts(f))
+                Assert.Equal("1/0/1", Counts(f))
                 Click(f.bRemoveAllItem)
                 Assert.Empty(Contacts(f))
                 Assert.Equal("0/0/0", Counts(f))

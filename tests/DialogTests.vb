@@ -62,7 +62,7 @@ Public Class DialogTests
     End Function
 
     <Fact>
-    Public Sub ValidateContacts_KeepsValidAddressesOnceCountsTheRestAndHandsThemBack()
+    Public Sub ValidateContacts_KeepsValidAddressesOnceCountsTheRestAndTheyReplaceTheMainList()
         Run(Sub()
                 Dim dialog = OpenValidate("a@example.com", "not valid", "a@example.com", "b@example.com")
                 Assert.Equal("4", dialog.Label1.Text)
@@ -78,8 +78,8 @@ Public Class DialogTests
                 dialog.Button3.PerformClick()
                 Assert.False(dialog.Visible)
                 Dim main = Forms.Form1
-                Assert.Equal({"a@example.com", "b@example.com"}, Contacts(main).Skip(4))
-                Assert.Equal("6", main.LabelCount.Text)
+                Assert.Equal({"a@example.com", "b@example.com"}, Contacts(main))
+                Assert.Equal("2/2/0", Counts(main))
             End Sub)
     End Sub
 
