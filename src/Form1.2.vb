@@ -36,8 +36,8 @@ Partial Public Class Form1
         End If
 
         ' Writes no [Port], [ReturnTo] or [SSL] sections. Loading such a file leaves those fields
-        ' unchanged.
-        Dim profilo As String = "[User]" & vbNewLine & txtUsername.Text & vbNewLine & "[Password]" & vbNewLine & txtPassword.Text & vbNewLine & "[Smtp]" & vbNewLine & txtSmtp.Text & vbNewLine & "[Sender]" & vbNewLine & txtSender.Text & vbNewLine & "[Oggetto]" & vbNewLine & txtSubject.Text & vbNewLine & "[Html]" & profiloHtml & vbNewLine & "[Firma]" & txtFirma.Text
+        ' unchanged. The password is written encrypted for the current user, as bSaveProfilo does.
+        Dim profilo As String = "[User]" & vbNewLine & txtUsername.Text & vbNewLine & "[Password]" & vbNewLine & Convert.ToBase64String(ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(txtPassword.Text), Nothing, DataProtectionScope.CurrentUser)) & vbNewLine & "[Smtp]" & vbNewLine & txtSmtp.Text & vbNewLine & "[Sender]" & vbNewLine & txtSender.Text & vbNewLine & "[Oggetto]" & vbNewLine & txtSubject.Text & vbNewLine & "[Html]" & vbNewLine & profiloHtml & vbNewLine & "[Firma]" & vbNewLine & txtFirma.Text
 
         SaveFileDialog1.Filter = "Text file (*.txt)|*.txt|All (*.*)|*.*"
 
@@ -284,6 +284,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub lbAttacch_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lbAttacch.DragEnter
+        ' Files may be copied in; they are added on the drop.
+        If e.Data.GetFormats()(0) = "FileDrop" Then
+            e.Effect = DragDropEffects.Copy
+        End If
+
+    End Sub
+
+    Private Sub lbAttacch_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lbAttacch.DragDrop
         ' Only the first format offered by the drag data is checked. Each dropped path is added as
         ' it is, without checking for duplicates.
         If e.Data.GetFormats()(0) = "FileDrop" Then
@@ -521,18 +529,21 @@ Partial Public Class Form1
         OpenFileDialog1.Filter = "File CSV (*.csv)|*.csv"
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             FileToOpen = OpenFileDialog1.FileName
-            Dim sr As IO.StreamReader = IO.File.OpenText(FileToOpen)
-            Text = sr.ReadLine()
-            Do While Not Text Is Nothing
-                del = Text
-                del = del.Substring(0, del.Length() - 1)
-                del = del.Remove(0, 1)
-                ' Imported contacts are added already checked.
-                cContactList.Items.Add(del, True)
+            Using sr As IO.StreamReader = IO.File.OpenText(FileToOpen)
                 Text = sr.ReadLine()
-            Loop
-            Console.WriteLine("Fine del file")
-            sr.Close()
+                Do While Not Text Is Nothing
+                    del = Text
+                    ' A line too short to hold a quoted address, such as a blank line, is skipped.
+                    If del.Length() > 1 Then
+                        del = del.Substring(0, del.Length() - 1)
+                        del = del.Remove(0, 1)
+                        ' Imported contacts are added already checked.
+                        cContactList.Items.Add(del, True)
+                    End If
+                    Text = sr.ReadLine()
+                Loop
+                Console.WriteLine("Fine del file")
+            End Using
             txtLoadFile.Text = OpenFileDialog1.FileName
         End If
         ' Runs even when the dialog is cancelled, so the count is refreshed either way.
@@ -581,6 +592,12 @@ Partial Public Class Form1
                 End If
                 If nextLine.ToString = "[Password]" Then
                     uscita = reader.ReadLine
+                    ' A password that does not decrypt for this user, as in a profile saved in
+                    ' plain text, is taken as it is.
+                    Try
+                        uscita = System.Text.Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(uscita), Nothing, DataProtectionScope.CurrentUser))
+                    Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is CryptographicException
+                    End Try
                     txtPassword.Text = uscita.ToString
                 End If
                 If nextLine.ToString = "[Smtp]" Then
@@ -619,11 +636,9 @@ Partial Public Class Form1
                     uscita = reader.ReadLine
                     cbSSL.Checked = (uscita.ToString = "yes")
                 End If
-                ' Only the single line after [Firma] is read, and it replaces the signature.
+                ' The rest of the file after [Firma] is the signature, and it replaces the old one.
                 If nextLine.ToString = "[Firma]" Then
-                    uscita = reader.ReadLine
-                    ' ReadLine returns Nothing when [Firma] is the last line of the file: the
-                    ' signature is then empty.
+                    uscita = reader.ReadToEnd
                     txtFirma.Text = uscita
                 End If
 
@@ -662,8 +677,9 @@ Partial Public Class Form1
 
 
             ' Tags and values sit on separate lines, in the order bLoadProfilo looks for them.
-            ' [Firma] comes last, so the signature runs to the end of the file.
-            Dim myProfilo As String = "[User]" & vbNewLine & txtUsername.Text & vbNewLine & "[Password]" & vbNewLine & txtPassword.Text & vbNewLine & "[Smtp]" & vbNewLine & txtSmtp.Text & vbNewLine & "[Port]" & vbNewLine & txtPort.Text & vbNewLine & "[Sender]" & vbNewLine & txtSender.Text & vbNewLine & "[ReturnTo]" & vbNewLine & txtReplayTo.Text & vbNewLine & "[Oggetto]" & vbNewLine & txtSubject.Text & vbNewLine & "[Html]" & vbNewLine & profiloHtml & vbNewLine & "[SSL]" & vbNewLine & profiloSSL & vbNewLine & "[Firma]" & vbNewLine & txtFirma.Text
+            ' [Firma] comes last, so the signature runs to the end of the file. The password is
+            ' encrypted for the current Windows user (DPAPI) and written as base64.
+            Dim myProfilo As String = "[User]" & vbNewLine & txtUsername.Text & vbNewLine & "[Password]" & vbNewLine & Convert.ToBase64String(ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(txtPassword.Text), Nothing, DataProtectionScope.CurrentUser)) & vbNewLine & "[Smtp]" & vbNewLine & txtSmtp.Text & vbNewLine & "[Port]" & vbNewLine & txtPort.Text & vbNewLine & "[Sender]" & vbNewLine & txtSender.Text & vbNewLine & "[ReturnTo]" & vbNewLine & txtReplayTo.Text & vbNewLine & "[Oggetto]" & vbNewLine & txtSubject.Text & vbNewLine & "[Html]" & vbNewLine & profiloHtml & vbNewLine & "[SSL]" & vbNewLine & profiloSSL & vbNewLine & "[Firma]" & vbNewLine & txtFirma.Text
 
             SaveFileDialog1.Filter = "Text file (*.txt)|*.txt|All (*.*)|*.*"
             If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -694,8 +710,9 @@ Partial Public Class Form1
             Dim contenutoEML As String
 
             ' The sender address is used both as the display name and as the address. The To
-            ' header is left empty. Date uses Now, formatted for the current culture.
-            contenutoEML = "From: """ & txtSender.Text & """ <" & txtSender.Text & ">" & vbNewLine & "To: """"" & vbNewLine & "Subject: " & txtSubject.Text & vbNewLine & "Date: " & Now & vbNewLine & "MIME-Version: 1.0" & vbNewLine & "Content-Type: multipart/alternative;" & vbNewLine & "Content-Type: text/plain;" & vbNewLine & "charset = ""iso-8859-1""" & vbNewLine & "Content-Transfer-Encoding : quoted-printable" & vbNewLine & txtBody.Text
+            ' header is left empty. Date is Now in GMT, in the RFC 1123 form. The body follows a
+            ' blank line as it is, in UTF-8 like the whole file.
+            contenutoEML = "From: """ & txtSender.Text & """ <" & txtSender.Text & ">" & vbNewLine & "To: """"" & vbNewLine & "Subject: " & txtSubject.Text & vbNewLine & "Date: " & Now.ToUniversalTime.ToString("r") & vbNewLine & "MIME-Version: 1.0" & vbNewLine & "Content-Type: text/plain; charset=""utf-8""" & vbNewLine & "Content-Transfer-Encoding: 8bit" & vbNewLine & vbNewLine & txtBody.Text
             writer.Write(contenutoEML)
             writer.Close()
         End If

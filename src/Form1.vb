@@ -226,72 +226,75 @@ Partial Public Class Form1
 
                 ' A new client and message are built for every checked contact, so each mail
                 ' carries exactly one To address and recipients never see each other.
-                Dim SmtpServer As New SmtpClient
-                Dim mail As New MailMessage
-                SmtpServer.Credentials = New Net.NetworkCredential(txtUsername.Text, txtPassword.Text)
-                SmtpServer.Host = txtSmtp.Text
+                ' The client, the message and its attachment files are released after each send,
+                ' whether it succeeds or fails. The attachments are listed on their own because
+                ' Mono's MailMessage.Dispose leaves them open.
+                Using SmtpServer As New SmtpClient, mail As New MailMessage, allegati As AttachmentCollection = mail.Attachments
+                    SmtpServer.Credentials = New Net.NetworkCredential(txtUsername.Text, txtPassword.Text)
+                    SmtpServer.Host = txtSmtp.Text
 
-                'Porta
-                If txtPort.Text <> "" Then
-                    ' A non-numeric port throws here, inside the Try, so every contact then fails
-                    ' the same way.
-                    SmtpServer.Port = txtPort.Text
-                Else
-                    ' 587 is used only when the port box is blank.
-                    SmtpServer.Port = 587
-                End If
+                    'Porta
+                    If txtPort.Text <> "" Then
+                        ' A non-numeric port throws here, inside the Try, so every contact then fails
+                        ' the same way.
+                        SmtpServer.Port = txtPort.Text
+                    Else
+                        ' 587 is used only when the port box is blank.
+                        SmtpServer.Port = 587
+                    End If
 
-                'SSL
-                If cbSSL.Checked = True Then
-                    SmtpServer.EnableSsl = True
-                Else
-                    SmtpServer.EnableSsl = False
-                End If
-
-
-                'Html
-                If rbHtml.Checked = True Then
-                    mail.IsBodyHtml = True
-                Else
-                    mail.IsBodyHtml = False
-                End If
-
-                'ReplayTo
-                If txtReplayTo.Text <> "" Then
-                    mail.ReplyTo = New System.Net.Mail.MailAddress("" & txtReplayTo.Text & "")
-                End If
-
-                'notifica mancata consegna
-                If cbDeliveryFailure.Checked = True Then
-                    mail.DeliveryNotificationOptions = Net.Mail.DeliveryNotificationOptions.OnFailure
-
-                End If
-
-                'Add sender e contact to mail
-                mail.From = New System.Net.Mail.MailAddress("" & txtSender.Text & "")
-                mail.To.Add(item)
-                mail.Subject = txtSubject.Text
-                ' The signature follows the body after a CRLF; in HTML mode that CRLF does not
-                ' render as a line break.
-                mail.Body = txtBody.Text & vbCrLf & txtFirma.Text
-
-                Dim n As Integer
-                Dim att As System.Net.Mail.Attachment
-                Dim i As Integer
+                    'SSL
+                    If cbSSL.Checked = True Then
+                        SmtpServer.EnableSsl = True
+                    Else
+                        SmtpServer.EnableSsl = False
+                    End If
 
 
-                n = lbAttacch.Items.Count
+                    'Html
+                    If rbHtml.Checked = True Then
+                        mail.IsBodyHtml = True
+                    Else
+                        mail.IsBodyHtml = False
+                    End If
 
-                If n.ToString <> "0" Then
-                    For i = 0 To lbAttacch.Items.Count - 1
-                        ' Attachments are opened again from their paths for every message, so a
-                        ' file removed mid-run fails only the later contacts.
-                        att = New System.Net.Mail.Attachment(lbAttacch.Items(i).ToString)
-                        mail.Attachments.Add(att)
-                    Next i
-                End If
+                    'ReplayTo
+                    If txtReplayTo.Text <> "" Then
+                        mail.ReplyTo = New System.Net.Mail.MailAddress("" & txtReplayTo.Text & "")
+                    End If
 
-                SmtpServer.Send(mail)
+                    'notifica mancata consegna
+                    If cbDeliveryFailure.Checked = True Then
+                        mail.DeliveryNotificationOptions = Net.Mail.DeliveryNotificationOptions.OnFailure
+
+                    End If
+
+                    'Add sender e contact to mail
+                    mail.From = New System.Net.Mail.MailAddress("" & txtSender.Text & "")
+                    mail.To.Add(item)
+                    mail.Subject = txtSubject.Text
+                    ' The signature follows the body after a CRLF; in HTML mode that CRLF does not
+                    ' render as a line break.
+                    mail.Body = txtBody.Text & vbCrLf & txtFirma.Text
+
+                    Dim n As Integer
+                    Dim att As System.Net.Mail.Attachment
+                    Dim i As Integer
+
+
+                    n = lbAttacch.Items.Count
+
+                    If n.ToString <> "0" Then
+                        For i = 0 To lbAttacch.Items.Count - 1
+                            ' Attachments are opened again from their paths for every message, so a
+                            ' file removed mid-run fails only the later contacts.
+                            att = New System.Net.Mail.Attachment(lbAttacch.Items(i).ToString)
+                            mail.Attachments.Add(att)
+                        Next i
+                    End If
+
+                    SmtpServer.Send(mail)
+                End Using
 
                 txtReport.SelectedText = "E-Mail to: " & item & " sent successfully..." & vbCrLf & vbCrLf
                 ' The bar advances only on success, while its Maximum is the total item count, so

@@ -20,6 +20,11 @@ Public Class frmImpostazioni
         For Each font In fontCollection.Families
             cbFonts.Items.Add(font.Name)
         Next
+        fontCollection.Dispose()
+
+        ' The dialog starts from the saved font and size, so OK alone keeps them.
+        cbFonts.Text = My.Settings.bodyTxtFont
+        nUD.Value = My.Settings.bodyTxtSize
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bTxtColor.Click
@@ -51,8 +56,7 @@ Public Class frmImpostazioni
         My.Settings.bodyTxtBg = bBgColor.BackColor.ToString()
         ' CInt rounds a fractional Decimal to even, so 12.5 is saved as 12.
         My.Settings.bodyTxtSize = CInt(nUD.Value)
-        ' Text, not SelectedItem: a typed name is saved as is, and an empty string if nothing was
-        ' chosen.
+        ' Text, not SelectedItem: a typed name is saved as is.
         My.Settings.bodyTxtFont = cbFonts.Text
         My.Settings.Save()
 

@@ -116,6 +116,7 @@ Public Class frmValidateContact
                 Label1.Text = ListBox1.Items.Count
             End If
         Catch e2 As Exception
+            MsgBox(e2.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 

@@ -75,4 +75,25 @@ Public Class BodyTests
                 Assert.Empty(f.lbAttacch.Items)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SaveAsEml_WritesWellFormedHeadersABlankLineAndTheBody()
+        Dim dir = NewFolder()
+        Run(Sub()
+                Dim f = NewMain()
+                f.txtSender.Text = "me@example.com"
+                f.txtSubject.Text = "Hello"
+                f.txtBody.Text = "<div align=left>è</div>"
+                Answer(Sub() f.ComeFileemlToolStripMenuItem.PerformClick(), PickFile(dir & "/m.eml"))
+            End Sub)
+        Dim eml = File.ReadAllText(dir & "/m.eml")
+        Dim blank = eml.IndexOf(vbCrLf & vbCrLf)
+        Assert.Equal("<div align=left>è</div>", eml.Substring(blank + 4))
+        Dim headers = eml.Substring(0, blank).Split({vbCrLf}, StringSplitOptions.None)
+        Assert.All(headers, Sub(h) Assert.Matches("^[A-Za-z-]+: ", h))
+        Assert.Contains("Subject: Hello", headers)
+        Assert.Contains("Content-Type: text/plain; charset=""utf-8""", headers)
+        Assert.Single(headers, Function(h) h.StartsWith("Content-Type:"))
+        DateTime.ParseExact(headers.Single(Function(h) h.StartsWith("Date: ")).Substring(6), "r", Globalization.CultureInfo.InvariantCulture)
+    End Sub
 End Class

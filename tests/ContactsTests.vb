@@ -111,8 +111,9 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub CsvImport_OfAnExportedList_GivesBackTheSameCheckedAddresses()
+    Public Sub CsvImport_OfAnExportedList_GivesBackTheSameCheckedAddresses_AndSkipsABlankLine()
         Dim dir = NewFolder()
+        File.WriteAllText(dir & "/blank.csv", """c@example.com""" & vbCrLf & vbCrLf)
         Run(Sub()
                 Dim f = NewMain()
                 f.cContactList.Items.AddRange({"a@example.com", "b@example.com"})
@@ -121,6 +122,8 @@ Public Class ContactsTests
                 Answer(Sub() f.FileCSVExcelToolStripMenuItem1.PerformClick(), PickFile(dir & "/list.csv"))
                 Assert.Equal({"a@example.com", "b@example.com"}, Contacts(f))
                 Assert.Equal("2/2/0", Counts(f))
+                Answer(Sub() f.FileCSVExcelToolStripMenuItem1.PerformClick(), PickFile(dir & "/blank.csv"))
+                Assert.Equal({"a@example.com", "b@example.com", "c@example.com"}, Contacts(f))
             End Sub)
     End Sub
 End Class

@@ -1,7 +1,7 @@
 Public Class DialogTests
 
     <Fact>
-    Public Sub Settings_OkSavesFontAndSizeForTheNextStart_CancelSavesNothing()
+    Public Sub Settings_OkSavesFontAndSizeForTheNextStart_CancelOrOkAloneChangesNothing()
         Dim settings = Global.Fast_ML.My.MySettings.Default
         Try
             Run(Sub()
@@ -18,6 +18,8 @@ Public Class DialogTests
                     dialog.nUD.Value = 30
                     dialog.bAnnulla.PerformClick()
                     Assert.False(dialog.Visible)
+                    NewMain().ImpostazioniToolStripMenuItem.PerformClick()
+                    Forms.frmImpostazioni.bOk.PerformClick()
 
                     settings.Reload()
                     Assert.Equal(chosen, settings.bodyTxtFont)

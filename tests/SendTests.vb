@@ -36,6 +36,8 @@ Public Class SendTests
                 f.cContactList.Items.Add("off" & id & "@example.com", False)
                 Click(f.bSendMail)
                 report = f.txtReport.Text
+                ' The sends have released the attachment file.
+                File.Open(dir & "/note.txt", FileMode.Open, FileAccess.ReadWrite, FileShare.None).Dispose()
             End Sub)
         For Each who In {"one", "two"}
             Dim mail = Assert.Single(Received(who & id & "@example.com"))
