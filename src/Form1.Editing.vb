@@ -57,7 +57,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bUncheckAll.Click
+    Private Sub bUncheckAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bUncheckAll.Click
         Dim i As Integer
         For i = 0 To cContactList.Items.Count - 1
             cContactList.SetItemChecked(i, (False))
@@ -67,7 +67,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button3_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bRemoveAllItem.Click
+    Private Sub bRemoveAllItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bRemoveAllItem.Click
         cContactList.Items.Clear()
         ' Refreshes the contact count after the list is emptied.
         ContaContatti()
@@ -108,7 +108,7 @@ Partial Public Class Form1
 
     'Carica il file nel body
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyLoad.Click
+    Private Sub tsBodyLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyLoad.Click
         OpenFileDialog1.Filter = "Text file (*.txt)|*.txt|File HTML (*.html)|*.html|All (*.*)|*.*"
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' The file is read as plain text, so HTML source shows up as markup rather than being
@@ -119,7 +119,7 @@ Partial Public Class Form1
 
     'Salva il body in un file
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodySave.Click
+    Private Sub tsBodySave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodySave.Click
         SaveFileDialog1.Filter = "Text file (*.txt)|*.txt|File HTML (*.html)|*.html|All (*.*)|*.*"
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim writer As New System.IO.StreamWriter(SaveFileDialog1.FileName)
@@ -132,7 +132,7 @@ Partial Public Class Form1
     End Sub
 
     'Anteprima mail
-    Private Sub ToolStripButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyPreview.Click
+    Private Sub tsBodyPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyPreview.Click
         ' The preview always goes to the same file in the current directory, so each preview
         ' overwrites the last one. It is then opened with the default handler for .html.
         Dim pathFilePrewiew As String = My.Computer.FileSystem.CurrentDirectory & "\preview_mail.html"
@@ -153,22 +153,22 @@ Partial Public Class Form1
     ' Toolbar MAil Body
 
     ' Taglia
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyCut.Click
+    Private Sub tsBodyCut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyCut.Click
         txtBody.Cut()
     End Sub
 
     ' Copia
-    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyCopy.Click
+    Private Sub tsBodyCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyCopy.Click
         txtBody.Copy()
     End Sub
 
     ' Incolla
-    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyPaste.Click
+    Private Sub tsBodyPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyPaste.Click
         txtBody.Paste()
     End Sub
 
     'Allinea a sinistra testo
-    Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyAlignLeft.Click
+    Private Sub tsBodyAlignLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyAlignLeft.Click
         ' Assigning SelectedText replaces the current selection, so any selected text is replaced
         ' by the empty tag pair, not wrapped in it. With no selection the tag is inserted at the
         ' caret.
@@ -176,22 +176,22 @@ Partial Public Class Form1
     End Sub
 
     'Allinea center testo
-    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyAlignCenter.Click
+    Private Sub tsBodyAlignCenter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyAlignCenter.Click
         txtBody.SelectedText = "<div align=center></div>"
     End Sub
 
     'Alinsea a destra testo
-    Private Sub ToolStripButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyAlignRight.Click
+    Private Sub tsBodyAlignRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyAlignRight.Click
         txtBody.SelectedText = "<div align=right></div>"
     End Sub
 
     'Scrive in bold 
-    Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyBold.Click
+    Private Sub tsBodyBold_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyBold.Click
         txtBody.SelectedText = "<b></b>"
     End Sub
 
     'Scrive in italic 
-    Private Sub ToolStripButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyItalic.Click
+    Private Sub tsBodyItalic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyItalic.Click
         txtBody.SelectedText = "<i></i>"
     End Sub
 
@@ -476,7 +476,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyHr.Click
+    Private Sub tsBodyHr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyHr.Click
         txtBody.SelectedText = "<hr>"
     End Sub
 
@@ -555,7 +555,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Clears more than Button3_Click_3 does: port, reply-to and SSL are also reset.
     ''' </summary>
-    Private Sub Button3_Click_4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bNewProfilo.Click
+    Private Sub bNewProfilo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bNewProfilo.Click
         txtUsername.Text = ""
         txtPassword.Text = ""
         txtFirma.Text = ""

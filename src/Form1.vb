@@ -120,7 +120,7 @@ Partial Public Class Form1
 
     ' ------------------ TX RX Panel ------------------
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bAddContact.Click
+    Private Sub bAddContact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bAddContact.Click
         'aggiungi contatto
 
         If txtAddContatto.Text = "" Then
@@ -148,7 +148,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bLoadContactList.Click
+    Private Sub bLoadContactList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bLoadContactList.Click
 
 
         OpenFileDialog1.Filter = "Text file (*.txt)|*.txt|All (*.*)|*.*"
@@ -178,7 +178,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bCheckAll.Click
+    Private Sub bCheckAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bCheckAll.Click
         'Seleziona tutto in cContactList
         For i As Integer = 0 To cContactList.Items.Count - 1
             cContactList.SetItemChecked(i, True)
@@ -205,7 +205,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bSendMail.Click
+    Private Sub bSendMail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bSendMail.Click
 
         'Cursore busy
         Me.Cursor = Cursors.WaitCursor

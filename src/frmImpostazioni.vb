@@ -27,7 +27,7 @@ Public Class frmImpostazioni
         nUD.Value = My.Settings.bodyTxtSize
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bTxtColor.Click
+    Private Sub bTxtColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bTxtColor.Click
         If cDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             bTxtColor.BackColor = cDialog.Color
             txtPreview.ForeColor = cDialog.Color
@@ -41,7 +41,7 @@ Public Class frmImpostazioni
         End If
     End Sub
 
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nUD.ValueChanged
+    Private Sub nUD_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nUD.ValueChanged
 
     End Sub
 
