@@ -310,8 +310,8 @@ Partial Public Class Form1
     Private Sub tsBodyNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBodyNew.Click
         If txtBody.Text <> "" Then
             ' Only Yes clears the body. No and Cancel both keep the current text.
-            Dim funziona As DialogResult = MessageBox.Show("Go on?", "There are some contenents", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
-            Select Case funziona
+            Dim risposta As DialogResult = MessageBox.Show("Go on?", "There are some contenents", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+            Select Case risposta
                 Case Windows.Forms.DialogResult.Yes
                     txtBody.Text = ""
                 Case Else
@@ -522,25 +522,25 @@ Partial Public Class Form1
 
 
     Private Sub FileCSVExcelToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileCSVExcelToolStripMenuItem1.Click
-        Dim del As String
+        Dim contatto As String
         Dim FileToOpen As String
-        Dim Text As String
+        Dim Line As String
 
         OpenFileDialog1.Filter = "File CSV (*.csv)|*.csv"
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             FileToOpen = OpenFileDialog1.FileName
             Using sr As IO.StreamReader = IO.File.OpenText(FileToOpen)
-                Text = sr.ReadLine()
-                Do While Not Text Is Nothing
-                    del = Text
+                Line = sr.ReadLine()
+                Do While Not Line Is Nothing
+                    contatto = Line
                     ' A line too short to hold a quoted address, such as a blank line, is skipped.
-                    If del.Length() > 1 Then
-                        del = del.Substring(0, del.Length() - 1)
-                        del = del.Remove(0, 1)
+                    If contatto.Length() > 1 Then
+                        contatto = contatto.Substring(0, contatto.Length() - 1)
+                        contatto = contatto.Remove(0, 1)
                         ' Imported contacts are added already checked.
-                        cContactList.Items.Add(del, True)
+                        cContactList.Items.Add(contatto, True)
                     End If
-                    Text = sr.ReadLine()
+                    Line = sr.ReadLine()
                 Loop
                 Console.WriteLine("Fine del file")
             End Using
@@ -571,14 +571,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub bLoadProfilo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bLoadProfilo.Click
-        Dim writer As System.IO.FileStream
+        Dim stream As System.IO.FileStream
         Dim reader As System.IO.StreamReader
 
         Dim uscita As String
         OpenFileDialog1.Filter = "Text file (*.txt)|*.txt|All (*.*)|*.*"
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            writer = New System.IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
-            reader = New System.IO.StreamReader(writer)
+            stream = New System.IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
+            reader = New System.IO.StreamReader(stream)
             ' The stream has just been opened, so this seek leaves the reader at the start of the
             ' file.
             reader.BaseStream.Seek(0, IO.SeekOrigin.Begin)

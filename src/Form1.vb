@@ -78,15 +78,14 @@ Partial Public Class Form1
     Function PosizioneCursore()
 
         Dim ln As Integer
-        Dim width As Integer
+        Dim lastLine As Integer
         Dim col As Integer
 
         ln = txtBody.GetLineFromCharIndex(txtBody.SelectionStart)
-        ' Index of the line holding the last character, so width + 1 is the line count, not a
-        ' width.
-        width = txtBody.GetLineFromCharIndex(txtBody.TextLength)
+        ' Index of the line holding the last character, so lastLine + 1 is the line count.
+        lastLine = txtBody.GetLineFromCharIndex(txtBody.TextLength)
         col = txtBody.SelectionStart - txtBody.GetFirstCharIndexFromLine(ln)
-        Dim pos As String = String.Format("Line {0}/{1}, Column {2}", ln + 1, width + 1, col + 1)
+        Dim pos As String = String.Format("Line {0}/{1}, Column {2}", ln + 1, lastLine + 1, col + 1)
 
         Return pos
 
