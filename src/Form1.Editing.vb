@@ -20,7 +20,6 @@ Partial Public Class Form1
 
         ' Any error in this handler is ignored and execution continues with the next statement.
         On Error Resume Next
-        Dim iConta As String
         If cContactList.SelectedIndex <> -1 Then
             cContactList.Items.RemoveAt(cContactList.SelectedIndex)
         End If
@@ -78,7 +77,7 @@ Partial Public Class Form1
     Private Sub cContactList_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cContactList.Click
         ' With no selection SelectedIndex is -1, so the label reads "Contact 0/N". Index 2 of 10
         ' reads "Contact 3/10".
-        tsBodyMailCoordinate.Text = "Contact " & (CDbl(cContactList.SelectedIndex.ToString) + 1) & "/" & cContactList.Items.Count
+        tsBodyMailCoordinate.Text = "Contact " & (cContactList.SelectedIndex + 1) & "/" & cContactList.Items.Count
 
     End Sub
 
@@ -342,7 +341,6 @@ Partial Public Class Form1
     Private Sub RimuoviContattoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RimuoviContattoToolStripMenuItem.Click
         ' Any error in this handler is ignored and execution continues with the next statement.
         On Error Resume Next
-        Dim iConta As String
         If cContactList.SelectedIndex <> -1 Then
             cContactList.Items.RemoveAt(cContactList.SelectedIndex)
         End If
@@ -445,7 +443,7 @@ Partial Public Class Form1
                 Dim testa As String = "<table>"
                 coda = "</table>"
                 Dim writer As New System.IO.StreamWriter(SaveFileDialog1.FileName)
-                writer.WriteLine(testa.ToString)
+                writer.WriteLine(testa)
                 Dim i As Integer
                 For i = 0 To cContactList.Items.Count - 1
                     writer.WriteLine("<tr>")
@@ -457,7 +455,7 @@ Partial Public Class Form1
 
                 Next
 
-                writer.WriteLine(coda.ToString)
+                writer.WriteLine(coda)
                 writer.Close()
             End If
         Else
@@ -495,7 +493,7 @@ Partial Public Class Form1
             Dim i As Integer
             For i = 0 To cContactList.Items.Count - 1
                 ' Each contact is written on its own line, without quotes.
-                Dim line As String = "" & cContactList.Items.Item(i) & ""
+                Dim line As String = cContactList.Items.Item(i)
                 writer.WriteLine(line)
             Next
             writer.Close()
@@ -586,11 +584,11 @@ Partial Public Class Form1
             ' that is missing from the file leaves its field as it was.
             Do While reader.Peek() > -1
                 Dim nextLine As String = reader.ReadLine()
-                If nextLine.ToString = "[User]" Then
+                If nextLine = "[User]" Then
                     uscita = reader.ReadLine
                     txtUsername.Text = uscita.ToString
                 End If
-                If nextLine.ToString = "[Password]" Then
+                If nextLine = "[Password]" Then
                     uscita = reader.ReadLine
                     ' A password that does not decrypt for this user, as in a profile saved in
                     ' plain text, is taken as it is.
@@ -600,30 +598,30 @@ Partial Public Class Form1
                     End Try
                     txtPassword.Text = uscita.ToString
                 End If
-                If nextLine.ToString = "[Smtp]" Then
+                If nextLine = "[Smtp]" Then
                     uscita = reader.ReadLine
                     txtSmtp.Text = uscita.ToString
                 End If
-                If nextLine.ToString = "[Port]" Then
+                If nextLine = "[Port]" Then
                     uscita = reader.ReadLine
                     txtPort.Text = uscita.ToString
                 End If
 
-                If nextLine.ToString = "[Sender]" Then
+                If nextLine = "[Sender]" Then
                     uscita = reader.ReadLine
                     txtSender.Text = uscita.ToString
                 End If
-                If nextLine.ToString = "[ReturnTo]" Then
+                If nextLine = "[ReturnTo]" Then
                     uscita = reader.ReadLine
                     txtReplayTo.Text = uscita.ToString
                 End If
 
-                If nextLine.ToString = "[Oggetto]" Then
+                If nextLine = "[Oggetto]" Then
                     uscita = reader.ReadLine
                     txtSubject.Text = uscita.ToString
                 End If
                 ' "yes" sets HTML mode; "no" or any other value sets plain text.
-                If nextLine.ToString = "[Html]" Then
+                If nextLine = "[Html]" Then
                     uscita = reader.ReadLine
                     If uscita.ToString = "yes" Then
                         rbHtml.Checked = True
@@ -632,12 +630,12 @@ Partial Public Class Form1
                     End If
                 End If
                 ' "yes" checks SSL; any other value clears it.
-                If nextLine.ToString = "[SSL]" Then
+                If nextLine = "[SSL]" Then
                     uscita = reader.ReadLine
                     cbSSL.Checked = (uscita.ToString = "yes")
                 End If
                 ' The rest of the file after [Firma] is the signature, and it replaces the old one.
-                If nextLine.ToString = "[Firma]" Then
+                If nextLine = "[Firma]" Then
                     uscita = reader.ReadToEnd
                     txtFirma.Text = uscita
                 End If

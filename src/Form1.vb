@@ -97,8 +97,7 @@ Partial Public Class Form1
         LabelCount.Text = cContactList.Items.Count.ToString
         LabelCheckedCount.Text = cContactList.CheckedItems.Count.ToString
         LabelNotCheckeC.Text = (cContactList.Items.Count - cContactList.CheckedItems.Count).ToString
-        ' The count string is converted to Integer on assignment.
-        pBar.Maximum = cContactList.Items.Count.ToString
+        pBar.Maximum = cContactList.Items.Count
 
         Return LabelCount.Text
 
@@ -138,7 +137,7 @@ Partial Public Class Form1
                 Next
             End If
             ' New contacts start checked, so they are included in the next send.
-            cContactList.Items.Add(CStr(txtAddContatto.Text), True)
+            cContactList.Items.Add(txtAddContatto.Text, True)
             txtAddContatto.Text = ""
             ContaContatti()
         Else
@@ -259,7 +258,7 @@ Partial Public Class Form1
 
                     'ReplayTo
                     If txtReplayTo.Text <> "" Then
-                        mail.ReplyTo = New System.Net.Mail.MailAddress("" & txtReplayTo.Text & "")
+                        mail.ReplyTo = New System.Net.Mail.MailAddress(txtReplayTo.Text)
                     End If
 
                     'notifica mancata consegna
@@ -269,21 +268,18 @@ Partial Public Class Form1
                     End If
 
                     'Add sender e contact to mail
-                    mail.From = New System.Net.Mail.MailAddress("" & txtSender.Text & "")
+                    mail.From = New System.Net.Mail.MailAddress(txtSender.Text)
                     mail.To.Add(item)
                     mail.Subject = txtSubject.Text
                     ' The signature follows the body after a CRLF; in HTML mode that CRLF does not
                     ' render as a line break.
                     mail.Body = txtBody.Text & vbCrLf & txtFirma.Text
 
-                    Dim n As Integer
                     Dim att As System.Net.Mail.Attachment
                     Dim i As Integer
 
 
-                    n = lbAttacch.Items.Count
-
-                    If n.ToString <> "0" Then
+                    If lbAttacch.Items.Count <> 0 Then
                         For i = 0 To lbAttacch.Items.Count - 1
                             ' Attachments are opened again from their paths for every message, so a
                             ' file removed mid-run fails only the later contacts.

@@ -16,7 +16,7 @@ Public Class frmTable
         Next
 
         ' Replaces any selection in the main editor's body.
-        Form1.txtBody.SelectedText = s.ToString
+        Form1.txtBody.SelectedText = s
         Me.Close()
     End Sub
 

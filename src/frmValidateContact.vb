@@ -26,9 +26,7 @@ Public Class frmValidateContact
 
     Private Sub frmValidateContact_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ToolStripDropDownButton2.Visible = False
-        Dim lblString As String
-        lblString = Form1.cContactList.Items.Count.ToString
-        Label1.Text = lblString
+        Label1.Text = Form1.cContactList.Items.Count.ToString
 
         Dim i As Integer
         For i = 0 To Form1.cContactList.Items.Count - 1
