@@ -284,7 +284,7 @@ Partial Public Class Form1
 
     Private Sub lbAttacch_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lbAttacch.DragEnter
         ' Files may be copied in; they are added on the drop.
-        If e.Data.GetFormats()(0) = "FileDrop" Then
+        If e.Data.GetFormats()(0) = DataFormats.FileDrop Then
             e.Effect = DragDropEffects.Copy
         End If
 
@@ -293,8 +293,8 @@ Partial Public Class Form1
     Private Sub lbAttacch_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lbAttacch.DragDrop
         ' Only the first format offered by the drag data is checked. Each dropped path is added as
         ' it is, without checking for duplicates.
-        If e.Data.GetFormats()(0) = "FileDrop" Then
-            For Each droppedFile As String In CType(e.Data.GetData("FileDrop", False), String())
+        If e.Data.GetFormats()(0) = DataFormats.FileDrop Then
+            For Each droppedFile As String In CType(e.Data.GetData(DataFormats.FileDrop, False), String())
                 lbAttacch.Items.Add(droppedFile)
             Next
         End If
